@@ -425,9 +425,7 @@ Public Class Form1
             ' e.Location is relative to the label, which moves with the form, so the offset from
             ' MousePos is the cursor movement since the last move. For example, with the form at
             ' (100,100), a grab at (50,10) and a move to (60,15), the form goes to (110,105).
-            Dim point = New Point(Me.Location + (e.Location - MousePos))
-            Me.Location = point
-            point = Nothing
+            Me.Location = Me.Location + (e.Location - MousePos)
         End If
     End Sub
 
