@@ -94,11 +94,9 @@ Public Class Form1
     ''' is reported as being offline.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs)
-        Dim CheckIsUpdated As String
         Try
             Using client = New WebClient
                 Using stream = client.OpenRead("http://www.google.com")
-                    CheckIsUpdated = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "C:\Server\Status.txt"
                     ' The old copy is removed first, because DownloadFile without the overwrite
                     ' flag throws when the destination file already exists.
                     If System.IO.File.Exists("C:\Server\Status.txt") Then My.Computer.FileSystem.DeleteFile("C:\Server\Status.txt")
@@ -115,11 +113,9 @@ Public Class Form1
 
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs)
-        Dim CheckIsUpdated As String
         Try
             Using client = New WebClient
                 Using stream = client.OpenRead("http://www.google.com")
-                    CheckIsUpdated = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "C:\Server\Changelog.txt"
                     If System.IO.File.Exists("C:\Server\Changelog.txt") Then My.Computer.FileSystem.DeleteFile("C:\Server\Changelog.txt")
                     My.Computer.Network.DownloadFile("http://IPVPS/PATH/NAME.TXT", "C:\Server\Changelog.txt")
                     Dim sr As New StreamReader("C:\Server\Changelog.txt")
